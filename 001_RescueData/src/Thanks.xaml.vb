@@ -1,0 +1,3 @@
+Public Class Thanks
+
+End Class

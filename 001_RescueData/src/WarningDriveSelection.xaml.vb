@@ -1,0 +1,3 @@
+Public Class WarningDriveSelection
+
+End Class
