@@ -59,6 +59,7 @@ Class Versionupdate
     End Sub
 
     Private Sub btnupgrade_Click(sender As Object, e As System.Windows.RoutedEventArgs)
-
+        Process.Start(System.AppDomain.CurrentDomain.BaseDirectory & "UpdatePanel.exe")
+        Environment.Exit(0)
     End Sub
 End Class

@@ -1,0 +1,32 @@
+Imports System.IO
+Class MainWindow
+
+    Private Sub btnregister_Click(sender As Object, e As System.Windows.RoutedEventArgs)
+        Dim obj As New Register
+        obj.Show()
+    End Sub
+
+    Private Sub btnupdate_Click(sender As Object, e As System.Windows.RoutedEventArgs)
+        Dim obj As New Versionupdate
+        obj.Show()
+    End Sub
+
+    Private Sub btnpreview_Click(sender As Object, e As System.Windows.RoutedEventArgs)
+        Dim dlg As New Microsoft.Win32.OpenFileDialog
+        If dlg.ShowDialog() = True Then
+            Dim obj As New Preview
+            Dim ext As String = Path.GetExtension(dlg.FileName).ToLower()
+            Select Case ext
+                Case ".txt"
+                    obj.txt = File.ReadAllText(dlg.FileName)
+                Case ".mp3", ".wav", ".wma", ".mp4", ".avi", ".wmv"
+                    obj.url = dlg.FileName
+                Case ".pdf", ".xls", ".xlsx", ".doc", ".docx", ".ppt", ".pptx"
+                    obj.pdf = ext
+                Case Else
+                    obj.str = dlg.FileName
+            End Select
+            obj.Show()
+        End If
+    End Sub
+End Class
