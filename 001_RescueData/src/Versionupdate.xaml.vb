@@ -35,7 +35,6 @@ Class Versionupdate
                                     Dim _Activate_code As String = element.SelectSingleNode("ActivationCode").InnerText
                                 Next
                                 doc.Save(activatefilename1)
-                                con.Open()
                             Next
                         End If
                     End Using
