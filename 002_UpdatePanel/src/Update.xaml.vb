@@ -166,6 +166,10 @@ Public Class Update
     End Sub
 
     Private Sub btnupgrade_Click(sender As Object, e As RoutedEventArgs)
-
+        Try
+            dpTimer.Stop()
+            upgradefile()
+        Catch ex As Exception
+        End Try
     End Sub
 End Class
