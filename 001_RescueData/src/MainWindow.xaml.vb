@@ -21,12 +21,16 @@ Class MainWindow
                     obj.txt = File.ReadAllText(dlg.FileName)
                 Case ".mp3", ".wav", ".wma", ".mp4", ".avi", ".wmv"
                     obj.url = dlg.FileName
-                Case ".pdf", ".xls", ".xlsx", ".doc", ".docx", ".ppt", ".pptx"
-                    obj.pdf = ext
-                Case Else
+                Case ".bmp", ".gif", ".ico", ".jpg", ".jpeg", ".png", ".tif", ".tiff"
                     obj.str = dlg.FileName
+                Case Else
+                    obj.pdf = ext
             End Select
             obj.Show()
         End If
+    End Sub
+
+    Private Sub Window_Closed(sender As Object, e As EventArgs)
+        Environment.Exit(0)
     End Sub
 End Class
