@@ -19,6 +19,7 @@ Class MainWindow
             Select Case ext
                 Case ".txt"
                     obj.txt = File.ReadAllText(dlg.FileName)
+                    obj.pdf = ext
                 Case ".mp3", ".wav", ".wma", ".mp4", ".avi", ".wmv"
                     obj.url = dlg.FileName
                 Case ".bmp", ".gif", ".ico", ".jpg", ".jpeg", ".png", ".tif", ".tiff"
