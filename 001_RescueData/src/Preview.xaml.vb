@@ -67,6 +67,7 @@ Public Class Preview
     ''' The window is only hidden, not closed, so the same instance can be shown again.
     ''' </summary>
     Private Sub close_MouseLeftButtonDown(sender As Object, e As System.Windows.Input.MouseButtonEventArgs)
+        McMediaElement.Close()
         Me.Hide()
         Dim path As String = AppDomain.CurrentDomain.BaseDirectory + "Mediafile"
         DeleteDirectory(path)
@@ -74,7 +75,7 @@ Public Class Preview
 
     ''' <summary>
     ''' Only files directly in the folder are deleted; subfolders and the folder itself stay. The
-    ''' first file that fails, for example one still open by the player, ends the loop silently and
+    ''' first file that fails, for example one still open elsewhere, ends the loop silently and
     ''' leaves the remaining files in place.
     ''' </summary>
     Private Sub DeleteDirectory(ByVal path As String)

@@ -28,8 +28,11 @@ Public Class Splashs
                     con.Open()
                     Dim daymonth As DateTime
                     daymonth = DateTime.Now
-                    Dim Update_Date As New SqlClient.SqlCommand("Update User_Registeration set LastUsed=@LastUsed", con)
+                    Dim doc As New Xml.XmlDocument()
+                    doc.Load(System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml")
+                    Dim Update_Date As New SqlClient.SqlCommand("Update User_Registeration set LastUsed=@LastUsed where Keys=@Keys", con)
                     Update_Date.Parameters.AddWithValue("@LastUsed", CStr(daymonth))
+                    Update_Date.Parameters.AddWithValue("@Keys", doc.SelectSingleNode("Record/Code/ActivationCode").InnerText)
                     Update_Date.ExecuteNonQuery()
                     i = 1
                     con.Close()

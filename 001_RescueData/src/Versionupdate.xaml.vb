@@ -46,6 +46,7 @@ Class Versionupdate
                 btnupgrade.Visibility = Windows.Visibility.Visible
             End If
         Catch ex As Exception
+            txtupdate.Text = ex.Message
         End Try
     End Sub
 
