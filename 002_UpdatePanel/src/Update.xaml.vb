@@ -39,6 +39,7 @@ Public Class Update
             End If
 
         Catch ex As Exception
+            txtupdate.Text = ex.Message
         End Try
     End Sub
     Private Sub upgradefile()
@@ -75,7 +76,7 @@ Public Class Update
         Dim start As New System.Diagnostics.ProcessStartInfo
         start.FileName = AppPath & "RescueData.exe"  ' Specify your file name 
         start.WorkingDirectory = AppPath ' Specify your file path
-        start.Arguments = "<specify the command line arguments here if necessary>"
+        start.Arguments = ""
         Process.Start(start)
         Environment.Exit(0)
 
@@ -170,6 +171,7 @@ Public Class Update
             dpTimer.Stop()
             upgradefile()
         Catch ex As Exception
+            txtupdate.Text = ex.Message
         End Try
     End Sub
 End Class
