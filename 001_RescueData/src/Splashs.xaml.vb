@@ -21,20 +21,16 @@ Public Class Splashs
             count += 1
             PBar.Value = count
             percent.Text = Convert.ToString(count) & "%"
-            Dim i As Integer = 0
             If count = 100 Then
                 dpTimer.Stop()
                 Using con As New System.Data.SqlClient.SqlConnection("Data Source=203.0.113.10;Initial Catalog=norronex;User ID=<db-user>;Password=<db-password>;  pooling='true';Max Pool Size=1024; MultipleActiveResultSets=True")
                     con.Open()
-                    Dim daymonth As DateTime
-                    daymonth = DateTime.Now
                     Dim doc As New Xml.XmlDocument()
                     doc.Load(System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml")
                     Dim Update_Date As New SqlClient.SqlCommand("Update User_Registeration set LastUsed=@LastUsed where Keys=@Keys", con)
-                    Update_Date.Parameters.AddWithValue("@LastUsed", CStr(daymonth))
+                    Update_Date.Parameters.AddWithValue("@LastUsed", CStr(DateTime.Now))
                     Update_Date.Parameters.AddWithValue("@Keys", doc.SelectSingleNode("Record/Code/ActivationCode").InnerText)
                     Update_Date.ExecuteNonQuery()
-                    i = 1
                     con.Close()
                 End Using
                 Dim MW As New MainWindow

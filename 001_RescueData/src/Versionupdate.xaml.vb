@@ -14,7 +14,6 @@ Class Versionupdate
             counts += 1
             PBar.Value = counts
             percent.Text = Convert.ToString(counts) & "%"
-            Dim i As Integer = 0
             If counts = 100 Then
                 dpTimer.Stop()
                 Using con As New System.Data.SqlClient.SqlConnection("Data Source=203.0.113.10;Initial Catalog=norronex;User ID=<db-user>;Password=<db-password>; Connect Timeout=20000; pooling='true';Max Pool Size=1024; MultipleActiveResultSets=True")

@@ -3,7 +3,6 @@ Imports System.Xml
 Imports System.IO
 Imports System.Net.Http
 Imports System.Data
-Imports System.Net.NetworkInformation
 Imports System.Text.RegularExpressions
 Imports System.IO.Compression
 Imports System.Net
@@ -32,7 +31,6 @@ Public Class Update
             counts += 1
             PBar.Value = counts
             percent.Text = Convert.ToString(counts) & "%"
-            Dim ab As Integer = 0
             If counts = 100 Then
                 dpTimer.Stop()
                 upgradefile()
@@ -43,7 +41,6 @@ Public Class Update
         End Try
     End Sub
     Private Sub upgradefile()
-        Dim NIC As Boolean = NetworkInterface.GetIsNetworkAvailable
         Dim filename As String = "RescueData.zip"
         Dim url As String = "https://s3.us-central-1.wasabisys.com/lanbevik-software-and-apps/update-application/RescueData.zip"
         Dim sExe As String = "RescueData.exe"
@@ -74,8 +71,8 @@ Public Class Update
         ZipFile.ExtractToDirectory(DESTINATION, AppPath)
         Call getversion()
         Dim start As New System.Diagnostics.ProcessStartInfo
-        start.FileName = AppPath & "RescueData.exe"  ' Specify your file name 
-        start.WorkingDirectory = AppPath ' Specify your file path
+        start.FileName = AppPath & sExe
+        start.WorkingDirectory = AppPath
         start.Arguments = ""
         Process.Start(start)
         Environment.Exit(0)
