@@ -19,13 +19,13 @@ Class MainWindow
             Select Case ext
                 Case ".txt"
                     obj.txt = File.ReadAllText(dlg.FileName)
-                    obj.pdf = ext
+                    obj.extension = ext
                 Case ".mp3", ".wav", ".wma", ".mp4", ".avi", ".wmv"
                     obj.url = dlg.FileName
                 Case ".bmp", ".gif", ".ico", ".jpg", ".jpeg", ".png", ".tif", ".tiff"
-                    obj.str = dlg.FileName
+                    obj.imagepath = dlg.FileName
                 Case Else
-                    obj.pdf = ext
+                    obj.extension = ext
             End Select
             obj.Show()
         End If

@@ -3,13 +3,13 @@ Imports System.Windows
 Imports System.Windows.Input
 Public Class Preview
 
-    Private _str As String
-    Public Property str() As String
+    Private _imagepath As String
+    Public Property imagepath() As String
         Get
-            Return _str
+            Return _imagepath
         End Get
         Set(ByVal value As String)
-            _str = value
+            _imagepath = value
         End Set
     End Property
     Private _txt As String
@@ -30,13 +30,13 @@ Public Class Preview
             _url = value
         End Set
     End Property
-    Private _pdf As String
-    Public Property pdf() As String
+    Private _extension As String
+    Public Property extension() As String
         Get
-            Return _pdf
+            Return _extension
         End Get
         Set(ByVal value As String)
-            _pdf = value
+            _extension = value
         End Set
     End Property
 
@@ -94,8 +94,8 @@ Public Class Preview
     End Sub
 
     ''' <summary>
-    ''' The first non-empty property wins, in the order txt, url, pdf, str. VB compares a String to
-    ''' Nothing as if it were "", so an empty string also falls through to the next case.
+    ''' The first non-empty property wins, in the order txt, url, extension, imagepath. VB compares a
+    ''' String to Nothing as if it were "", so an empty string also falls through to the next case.
     ''' </summary>
     Private Sub Window_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs)
 
@@ -132,13 +132,13 @@ Public Class Preview
                         McMediaElement.Play()
 
                     Case Else
-                        Select Case pdf
+                        Select Case extension
 
                             Case Is <> Nothing
                                 PictureBox2.Visibility = Visibility.Visible
                                 ' The value is matched against these exact extensions, leading dot
                                 ' included. Anything not listed shows the no_image icon.
-                                Select Case pdf
+                                Select Case extension
                                     Case ".pdf"
                                         Dim preview1 As New System.Windows.Media.Imaging.BitmapImage(New Uri("Resources/pdico.png", UriKind.Relative))
                                         PictureBox2.Source = preview1
@@ -166,10 +166,10 @@ Public Class Preview
                                 End Select
 
                             Case Else
-                                ' This is the fallback when txt, url and pdf are all empty, so str
-                                ' must then hold an image path or URI. CStr(Nothing) gives Nothing
-                                ' and the Uri constructor throws on it.
-                                bindimg(str)
+                                ' This is the fallback when txt, url and extension are all empty, so
+                                ' imagepath must then hold an image path or URI. CStr(Nothing) gives
+                                ' Nothing and the Uri constructor throws on it.
+                                bindimg(imagepath)
                                 PictureBox1.Visibility = Visibility.Visible
                                 TextBox1.Visibility = Visibility.Hidden
                                 McMediaElement.Visibility = Visibility.Hidden

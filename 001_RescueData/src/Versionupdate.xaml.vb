@@ -23,17 +23,17 @@ Class Versionupdate
                         Dim da As New System.Data.SqlClient.SqlDataAdapter(cmd)
                         da.Fill(ds)
                         con.Close()
-                        Dim activatefilename1 As String
-                        activatefilename1 = System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml"
+                        Dim activatefilename As String
+                        activatefilename = System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml"
                         If ds.Tables(0).Rows.Count > 0 Then
                             For B = 0 To ds.Tables(0).Rows.Count - 1
                                 Dim doc As New XmlDocument()
-                                doc.Load(activatefilename1)
+                                doc.Load(activatefilename)
                                 Dim nodeList As Xml.XmlNodeList = doc.SelectNodes("Record/Code")
                                 For Each element As Xml.XmlElement In nodeList
                                     Dim _Activate_code As String = element.SelectSingleNode("ActivationCode").InnerText
                                 Next
-                                doc.Save(activatefilename1)
+                                doc.Save(activatefilename)
                             Next
                         End If
                     End Using

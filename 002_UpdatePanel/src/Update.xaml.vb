@@ -53,14 +53,14 @@ Public Class Update
             client.DownloadFile(url, DESTINATION)
         End Using
         Dim dir As New DirectoryInfo(AppPath)
-        Dim newapplication As String = AppDomain.CurrentDomain.BaseDirectory + "Activate_auth.xml"
+        Dim activationfile As String = AppDomain.CurrentDomain.BaseDirectory + "Activate_auth.xml"
         Dim doc As New XmlDocument()
-        doc.Load(newapplication)
+        doc.Load(activationfile)
         Dim cd As XmlNodeList = doc.SelectNodes("Record/Code")
         For Each xnode As XmlElement In cd
             xnode.SelectSingleNode("Isupdate").InnerText = "0"
         Next
-        doc.Save(newapplication)
+        doc.Save(activationfile)
 
         For Each fil As FileInfo In dir.GetFiles()
             If (fil.Name <> "UpdatePanel.exe" And fil.Name <> "UpdatePanel.exe.config" And fil.Name <> "UpdatePanel.pdb" And fil.Name <> "UpdatePanel.xml" And fil.Name <> "Activate_auth.xml" And fil.Name <> "System.Net.Http.Formatting.dll" And fil.Name <> "Newtonsoft.Json.dll" And fil.Name <> "Newtonsoft.Json.xml") Then
