@@ -82,8 +82,7 @@ Public Class Preview
         Try
             If (Directory.Exists(path)) Then
 
-                Dim filePath As String
-                For Each filePath In Directory.GetFiles(path)
+                For Each filePath As String In Directory.GetFiles(path)
                     System.IO.File.Delete(filePath)
 
                 Next
@@ -99,11 +98,10 @@ Public Class Preview
     ''' </summary>
     Private Sub Window_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs)
 
-        Dim idtxt As String = txt
-        Select Case idtxt
+        Select Case txt
 
             Case Is <> Nothing
-                Bindtxt(idtxt)
+                Bindtxt(txt)
                 PictureBox1.Visibility = Visibility.Hidden
                 TextBox1.Visibility = Visibility.Hidden
                 Dim previewImage As New System.Windows.Media.Imaging.BitmapImage(New Uri("Resources/no_image.png", UriKind.Relative))
@@ -120,10 +118,9 @@ Public Class Preview
                         McMediaElement.Visibility = Visibility.Visible
                         mediabuttons.Visibility = Visibility.Visible
                         PictureBox2.Visibility = Visibility.Hidden
-                        Dim mediaUri As String = url
                         ' New Uri(String) accepts only an absolute URI, so url must be a full path
                         ' or URI; a relative one throws here.
-                        McMediaElement.Source = New Uri(mediaUri)
+                        McMediaElement.Source = New Uri(url)
                         ' LoadedBehavior is Manual, so nothing plays unless Play is called;
                         ' MediaOpened calls Play again once the media is ready.
                         McMediaElement.Play()
@@ -167,8 +164,8 @@ Public Class Preview
 
                             Case Else
                                 ' This is the fallback when txt, url and extension are all empty, so
-                                ' imagepath must then hold an image path or URI. CStr(Nothing) gives
-                                ' Nothing and the Uri constructor throws on it.
+                                ' imagepath must then hold an image path or URI; the Uri constructor
+                                ' throws on Nothing.
                                 bindimg(imagepath)
                                 PictureBox1.Visibility = Visibility.Visible
                                 TextBox1.Visibility = Visibility.Hidden
@@ -213,15 +210,15 @@ Public Class Preview
 
     Private Sub ChangeMediaSpeedRatio(ByVal sender As Object, ByVal args As RoutedPropertyChangedEventArgs(Of Double))
     End Sub
-    Private Sub bindimg(ByVal dimgdata As Object)
+    Private Sub bindimg(ByVal dimgdata As String)
         Dim oBmp As New System.Windows.Media.Imaging.BitmapImage
         oBmp.BeginInit()
         ' RelativeOrAbsolute takes both a local file path and a relative resource path.
-        oBmp.UriSource = New System.Uri(CStr(dimgdata), System.UriKind.RelativeOrAbsolute)
+        oBmp.UriSource = New System.Uri(dimgdata, System.UriKind.RelativeOrAbsolute)
         oBmp.EndInit()
         PictureBox1.Source = oBmp
     End Sub
-    Private Sub Bindtxt(ByVal txtdata As Object)
-        TextBox1.Text = CStr(txtdata)
+    Private Sub Bindtxt(ByVal txtdata As String)
+        TextBox1.Text = txtdata
     End Sub
 End Class
