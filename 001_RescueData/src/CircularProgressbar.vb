@@ -17,7 +17,7 @@ Public Class CircularProgressbar
             g.SmoothingMode = SmoothingMode.AntiAlias
 
             ' Draw foreground and background arc
-            g.DrawArc(blue, rect, (-90), (sweepAngle))
+            g.DrawArc(blue, rect, -90, sweepAngle)
             g.DrawArc(lightGray, rect, sweepAngle - 90, startAngle)
         End Using
 
@@ -25,7 +25,7 @@ Public Class CircularProgressbar
         Using f As New Font(Me.Font.FontFamily, 10)
             Dim str As String = percentage.ToString() & "%"
             Dim strSize As SizeF = g.MeasureString(str, f)
-            Dim pointCenter As New Point((CInt((rect.Left + rect.Width / 2 - strSize.Width / 2))), (CInt((rect.Top + rect.Height / 2 - strSize.Height / 2))))
+            Dim pointCenter As New Point(CInt(rect.Left + rect.Width / 2 - strSize.Width / 2), CInt(rect.Top + rect.Height / 2 - strSize.Height / 2))
 
             ' Draw text
             g.DrawString(str, f, Brushes.Black, pointCenter)

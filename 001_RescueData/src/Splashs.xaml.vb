@@ -7,8 +7,6 @@ Public Class Splashs
         If (sc.Status.Equals(ServiceProcess.ServiceControllerStatus.Stopped) _
                 OrElse sc.Status.Equals(ServiceProcess.ServiceControllerStatus.StopPending)) Then
             sc.Start()
-        Else
-
         End If
         dpTimer = New Windows.Threading.DispatcherTimer
         dpTimer.Interval = TimeSpan.FromMilliseconds(100)
