@@ -23,8 +23,7 @@ Class Versionupdate
                         Dim da As New System.Data.SqlClient.SqlDataAdapter(cmd)
                         da.Fill(ds)
                         con.Close()
-                        Dim activatefilename As String
-                        activatefilename = System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml"
+                        Dim activatefilename As String = System.AppDomain.CurrentDomain.BaseDirectory & "Activate_auth.xml"
                         If ds.Tables(0).Rows.Count > 0 Then
                             For B = 0 To ds.Tables(0).Rows.Count - 1
                                 Dim doc As New XmlDocument()

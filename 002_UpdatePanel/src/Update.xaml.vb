@@ -73,7 +73,6 @@ Public Class Update
         Dim start As New System.Diagnostics.ProcessStartInfo
         start.FileName = AppPath & sExe
         start.WorkingDirectory = AppPath
-        start.Arguments = ""
         Process.Start(start)
         Environment.Exit(0)
 
